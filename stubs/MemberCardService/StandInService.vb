@@ -135,11 +135,11 @@ Public Class StandInService
                     answer = DirectCast(value, SendXsRequest).oXsByte?.Select(Function(x) New SendXsReturn With {.sName = x.sName, .bOk = x.dBytes IsNot Nothing AndAlso x.dBytes.Length > 0}).ToArray()
                 Case TypeOf value Is CreateLongWcfConnectionRequest
                     Dim gateway = DirectCast(value, CreateLongWcfConnectionRequest).sGateWay
+                    gateways(gateway) = connection
                     Dim added As New ClientItemAdded({New ClientInfoBase With {.sId = gateway, .sIp = DirectCast(connection.Client.Client.RemoteEndPoint, IPEndPoint).Address.ToString()}})
                     For Each other In gateways.Values.Where(Function(c) c IsNot connection).Distinct()
                         Send(other, Callback(added))
                     Next
-                    gateways(gateway) = connection
                 Case TypeOf value Is KillLongWcfConnectionRequest
                     gateways.TryRemove(DirectCast(value, KillLongWcfConnectionRequest).sGateWay, Nothing)
                 Case TypeOf value Is SendMessageRequest

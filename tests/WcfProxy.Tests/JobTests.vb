@@ -151,6 +151,7 @@ Public Class JobTests
         Assert.Equal("shop1", Connect(first, service.Port).CreateLongWcfConnection(New CreateLongWcfConnectionRequest("shop1")).CreateLongWcfConnectionResult)
         Dim second As New Terminal()
         Dim secondClient = Connect(second, service.Port)
+        Assert.Throws(Of FaultException)(Function() client.CreateLongWcfConnection(New CreateLongWcfConnectionRequest(Nothing)))
         secondClient.CreateLongWcfConnection(New CreateLongWcfConnectionRequest("shop2"))
         Dim added = DirectCast(first.NextMessage(), ClientItemAdded).sData.Single()
         Assert.Equal({"shop2", "127.0.0.1"}, {added.sId, added.sIp})
